@@ -1,0 +1,40 @@
+Public Class Form1
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddItem("21x_Ciasto_piorunek", My.Resources._21x_Ciasto_piorunek)
+        AddItem("4x_Ciasto", My.Resources._4x_Ciasto)
+        AddItem("4x_Ciasto_piorunek", My.Resources._4x_Ciasto_piorunek)
+        AddItem("4x_Diamentowy_miecz", My.Resources._4x_Diamentowy_miecz)
+        AddItem("4x_Diamentowy_miecz_krew", My.Resources._4x_Diamentowy_miecz_krew)
+        AddItem("4x_Diamentowy_miecz_piorunek", My.Resources._4x_Diamentowy_miecz_piorunek)
+        AddItem("Bronze_Sword", My.Resources.Bronze_Sword)
+        AddItem("Ciasto_piorunek", My.Resources.Ciasto_piorunek)
+        AddItem("Diamentowy_miecz_krew", My.Resources.Diamentowy_miecz_krew)
+        AddItem("Diamentowy_miecz_piorunek", My.Resources.Diamentowy_miecz_piorunek)
+        AddItem("Drewniany_miecz_krew", My.Resources.Drewniany_miecz_krew)
+        AddItem("Grid_Chleb", My.Resources.Grid_Chleb)
+        AddItem("Grid_Ciasto", My.Resources.Grid_Ciasto)
+        AddItem("Grid_Diamentowa_motyka", My.Resources.Grid_Diamentowa_motyka)
+        AddItem("Grid_Diamentowa_opata", My.Resources.Grid_Diamentowa_opata)
+        AddItem("Grid_Diamentowa_siekiera", My.Resources.Grid_Diamentowa_siekiera)
+        AddItem("Grid_Diamentowe_buty", My.Resources.Grid_Diamentowe_buty)
+        AddItem("Grid_Diamentowe_nogawice", My.Resources.Grid_Diamentowe_nogawice)
+        AddItem("Grid_Diamentowy_hem", My.Resources.Grid_Diamentowy_hem)
+        AddItem("Grid_Diamentowy_kilof", My.Resources.Grid_Diamentowy_kilof)
+        AddItem("Grid_Diamentowy_miecz", My.Resources.Grid_Diamentowy_miecz)
+        AddItem("Grid_Diamentowy_napiernik", My.Resources.Grid_Diamentowy_napiernik)
+        AddItem("krew_Zoty_miecz", My.Resources.krew_Zoty_miecz)
+        AddItem("miecz_do_edyci", My.Resources.miecz_do_edyci)
+        AddItem("moneta", My.Resources.moneta)
+        AddItem("moneta1", My.Resources.moneta1)
+        AddItem("piorun[1]", My.Resources.piorun_1_)
+        AddItem("piorun[1]1", My.Resources.piorun_1_1)
+        AddItem("serce[1]", My.Resources.serce_1_)
+        AddItem("super_kilof[1]", My.Resources.super_kilof_1_)
+    End Sub
+
+    Private Sub AddItem(ByVal name As String, ByVal image As System.Drawing.Image)
+        ImageList1.Images.Add(name, image)
+        ListView1.Items.Add(name, name)
+    End Sub
+End Class
